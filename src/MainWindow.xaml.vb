@@ -6,7 +6,7 @@ Public Class MainWindow
             ' ShowDialog blocks this handler until the report viewer window closes.
             frm.ShowDialog()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "btnTest_Click")
         End Try
 
     End Sub

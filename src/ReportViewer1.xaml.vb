@@ -26,7 +26,6 @@ Public Class ReportViewer1
             ' Resolved against the working directory, not the executable folder; starting
             ' elsewhere makes Load fail and raises the message box.
             Dim FName As String = Curdir & "\ReportsTrz.xml"
-            reportName = "TestReport"
             rep.Load(FName, reportName)
             c1DocumentViewer.Document = rep.FixedDocumentSequence
             Dim tt As String = ""
