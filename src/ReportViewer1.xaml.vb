@@ -28,7 +28,6 @@ Public Class ReportViewer1
             Dim FName As String = Curdir & "\ReportsTrz.xml"
             rep.Load(FName, reportName)
             c1DocumentViewer.Document = rep.FixedDocumentSequence
-            Dim tt As String = ""
         Catch ex As Exception
             ' On failure no document is assigned, so the window stays open and empty.
             MsgBox(ex.Message, MsgBoxStyle.Critical, "ShowReport")
