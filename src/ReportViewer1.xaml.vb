@@ -14,11 +14,6 @@ Public Class ReportViewer1
 
     Public Sub New(ByVal _Modul As Integer, ByVal _reportName As String)
         InitializeComponent()
-        Try
-
-        Catch ex As Exception
-
-        End Try
     End Sub
     Public Sub ShowReport()
         Try
